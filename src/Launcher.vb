@@ -31,7 +31,7 @@ Public Class Launcher
     End Sub
 
     Private Sub geocalc_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles geocalc.Click
-        geo.Show()
+        GeomancyCalculator.Show()
     End Sub
 
     ''' <summary>
@@ -40,11 +40,11 @@ Public Class Launcher
     ''' not listed stay open.
     ''' </summary>
     Private Sub closeall_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles closeall.Click
-        geo.Close()
+        GeomancyCalculator.Close()
         smith.Close()
         calcmenu.Close()
-        exp.Close()
-        wv.Close()
+        XpToNextLevelForm.Close()
+        WorkValuesForm.Close()
         posse.Close()
         drakes.Close()
         redfood.Close()
@@ -63,7 +63,7 @@ Public Class Launcher
         creative.Close()
         words.Close()
         town.Close()
-        mobs.Close()
+        mobinfo.Close()
         dungsort.Close()
         mapdr.Close()
         maplab.Close()

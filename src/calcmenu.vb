@@ -5,14 +5,14 @@ Public Class calcmenu
 
     End Sub
     Private Sub expcalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles expcalc.Click
-        exp.Show()
+        XpToNextLevelForm.Show()
     End Sub
 
     ''' <summary>
     ''' Wired through Handles WorkValuesLabel; renaming that control requires updating this clause.
     ''' </summary>
     Private Sub wvcalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WorkValuesLabel.Click
-        wv.Show()
+        WorkValuesForm.Show()
     End Sub
 
     Private Sub possecalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles possecalc.Click

@@ -1,7 +1,7 @@
 Public Class dungsort
     Private m_SortingColumn As ColumnHeader
 
-    Private Sub currloc_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub currloc_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles currloc.KeyPress
         If Asc(e.KeyChar) < Asc("0") Or Asc(e.KeyChar) > Asc("9") Then e.Handled = True
         If Asc(e.KeyChar) = 8 Or Asc(e.KeyChar) = 44 Then e.Handled = False
 
