@@ -70,6 +70,8 @@ Public Class Launcher
         maplowlab.Close()
         maprotd.Close()
         mapsr.Close()
+        maplabbasement.Close()
+        damage.Close()
     End Sub
 
     Private Sub lab_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lab.Click

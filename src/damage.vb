@@ -2,13 +2,13 @@ Public Class damage
 
 #Region "Program Logic"
 
-    Public Function totaldamage() As Short
+    Public Function totaldamage() As Integer
 
         ' Physical stat adds 15% per point: base 100 with stat 10 gives 250.
-        Dim ok As Short = Math.Floor(Val(basedmg.Text) * (1 + 0.15 * Val(pstat.Text)))
+        Dim ok As Integer = Math.Floor(Val(basedmg.Text) * (1 + 0.15 * Val(pstat.Text)))
         Dim sok As Short = Math.Floor(Val(strtotpwr.Text))
         ' Mastery adds half of level times physical stat: level 4 with stat 10 adds 20.
-        Dim masterydamage As Short = Math.Floor(0.5 * Val(masterylvl.Text) * Val(pstat.Text))
+        Dim masterydamage As Integer = Math.Floor(0.5 * Val(masterylvl.Text) * Val(pstat.Text))
 
         ' Spec adds 5% per point to sword and strength damage only. Lifesteal and mastery are
         ' added after it.

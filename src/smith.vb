@@ -105,12 +105,12 @@ Public Class smith
             CreativeStat = CLng(Val(cstat.Text))
         End If
         Specialization = CLng(Val(SpecLevelBox.Text))
-        Dim SkillMinimum As Long
+        Dim SkillMinimum As Double
         ' The guard on 0 keeps the division from failing. This general result uses 1.68 and is
         ' kept only when both tokens and specialization are nonzero, because the branches below
         ' overwrite it with the 1.7 factor otherwise.
         If CreativeStat <> 0 Then
-            SkillMinimum = CLng(TotalComplexity / ((CreativeStat * 1.68) * (1 + (Specialization * 0.05)) * (1 + (MetalTokens * 0.1))))
+            SkillMinimum = CDbl(TotalComplexity / ((CreativeStat * 1.68) * (1 + (Specialization * 0.05)) * (1 + (MetalTokens * 0.1))))
             skillmin.Text = Rndup(CSng(Str(SkillMinimum)))
         End If
         If CreativeStat = Nothing Then
@@ -118,46 +118,46 @@ Public Class smith
         Else
             If MetalTokens = Nothing And Specialization = Nothing And CreativeStat > 0 Then
                 ' E.g. complexity 34 and creative stat 10: 34 / 17 = 2.
-                SkillMinimum = CLng(TotalComplexity / (CreativeStat * 1.7))
+                SkillMinimum = CDbl(TotalComplexity / (CreativeStat * 1.7))
                 skillmin.Text = Rndup(CSng(Str(SkillMinimum)))
 
             Else
                 If MetalTokens = Nothing And Specialization > 0 And CreativeStat > 0 Then
-                    SkillMinimum = CLng(TotalComplexity / (CreativeStat * 1.7 * (1 + (Specialization * 0.05))))
+                    SkillMinimum = CDbl(TotalComplexity / (CreativeStat * 1.7 * (1 + (Specialization * 0.05))))
                     skillmin.Text = Rndup(CSng(Str(SkillMinimum)))
 
                 Else
                     If Specialization = Nothing And MetalTokens > 0 And CreativeStat > 0 Then
-                        SkillMinimum = CLng(TotalComplexity / (CreativeStat * 1.7 * (1 + (MetalTokens * 0.1))))
+                        SkillMinimum = CDbl(TotalComplexity / (CreativeStat * 1.7 * (1 + (MetalTokens * 0.1))))
                         skillmin.Text = Rndup(CSng(Str(SkillMinimum)))
 
                     End If
                 End If
             End If
         End If
-        Dim TrivialLevel As Long
+        Dim TrivialLevel As Double
         If CreativeStat <> 0 Then
             ' Same ordering as the minimum skill: the 0.32 result stands only when tokens and
             ' specialization are both set, otherwise the 0.3 branches replace it.
-            TrivialLevel = CLng(TotalComplexity / ((CreativeStat * 0.32) * (1 + (Specialization * 0.05)) * (1 + (MetalTokens * 0.1))))
+            TrivialLevel = CDbl(TotalComplexity / ((CreativeStat * 0.32) * (1 + (Specialization * 0.05)) * (1 + (MetalTokens * 0.1))))
             trivial.Text = Rndup(CSng(Str(TrivialLevel)))
         End If
         If CreativeStat = Nothing Then
             trivial.Text = ""
         Else
             If MetalTokens = Nothing And Specialization = Nothing And CreativeStat > 0 Then
-                ' E.g. complexity 34 and creative stat 10: 34 / 3 = 11.33, which CLng makes 11.
-                TrivialLevel = CLng(TotalComplexity / (CreativeStat * 0.3))
+                ' E.g. complexity 34 and creative stat 10: 34 / 3 = 11.33, which Rndup makes 12.
+                TrivialLevel = CDbl(TotalComplexity / (CreativeStat * 0.3))
                 trivial.Text = Rndup(CSng(Str(TrivialLevel)))
 
             Else
                 If MetalTokens = Nothing And Specialization > 0 And CreativeStat > 0 Then
-                    TrivialLevel = CLng(TotalComplexity / (CreativeStat * 0.3 * (1 + (Specialization * 0.05))))
+                    TrivialLevel = CDbl(TotalComplexity / (CreativeStat * 0.3 * (1 + (Specialization * 0.05))))
                     trivial.Text = Rndup(CSng(Str(TrivialLevel)))
 
                 Else
                     If Specialization = Nothing And MetalTokens > 0 And CreativeStat > 0 Then
-                        TrivialLevel = CLng(TotalComplexity / (CreativeStat * 0.3 * (1 + (MetalTokens * 0.1))))
+                        TrivialLevel = CDbl(TotalComplexity / (CreativeStat * 0.3 * (1 + (MetalTokens * 0.1))))
                         trivial.Text = Rndup(CSng(Str(TrivialLevel)))
 
                     End If

@@ -12,6 +12,11 @@ Public Class DamageTests
         f.masterylvl.Text = "4"
         ' Mastery adds 0.5 * 4 * 10 = 20 after the spec.
         Assert.Equal("410", f.actualdamage.Text)
+        ' Three-digit base and stat with a high spec pass the Short range: (15984 + 10) * 3.5 + 200.
+        f.basedmg.Text = "999"
+        f.pstat.Text = "100"
+        f.fspec.Text = "50"
+        Assert.Equal("56179", f.actualdamage.Text)
         f.Close()
     End Sub
 

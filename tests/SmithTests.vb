@@ -15,10 +15,11 @@ Public Class SmithTests
         f.ingots.Text = "8"
         f.DustBox.Text = "2"
         Click(f.CalculateButton)
-        ' 8 Steel (3) with 2 dust: 24 + 9.6 = 33.6, rounded to 34; 34 / 17 = 2; 34 / 3 = 11.33.
+        ' 8 Steel (3) with 2 dust: 24 + 9.6 = 33.6, rounded to 34; 34 / 17 = 2; 34 / 3 = 11.33,
+        ' rounded up to 12.
         Assert.Equal(" 34", f.TotalDifficultyBox.Text)
         Assert.Equal("2", f.skillmin.Text)
-        Assert.Equal("11", f.trivial.Text)
+        Assert.Equal("12", f.trivial.Text)
         f.Close()
     End Sub
 
@@ -61,24 +62,24 @@ Public Class SmithTests
         Dim f = Sword(14, "64", "")
         Click(f.CalculateButton)
         Assert.Equal(" 960", f.TotalDifficultyBox.Text)
-        ' Neither: 960 / 17 = 56.5 and 960 / 3 = 320.
-        Assert.Equal("56", f.skillmin.Text)
+        ' Neither: 960 / 17 = 56.5 and 960 / 3 = 320. A fraction rounds up.
+        Assert.Equal("57", f.skillmin.Text)
         Assert.Equal("320", f.trivial.Text)
         ' Spec only: 960 / 18.7 = 51.3 and 960 / 3.3 = 290.9.
         f.SpecLevelBox.Text = "2"
         Click(f.CalculateButton)
-        Assert.Equal("51", f.skillmin.Text)
+        Assert.Equal("52", f.skillmin.Text)
         Assert.Equal("291", f.trivial.Text)
         ' Both: 960 / (16.8 * 1.1 * 1.1) = 47.2 and 960 / (3.2 * 1.1 * 1.1) = 247.9.
         f.token1.Checked = True
         Click(f.CalculateButton)
-        Assert.Equal("47", f.skillmin.Text)
+        Assert.Equal("48", f.skillmin.Text)
         Assert.Equal("248", f.trivial.Text)
         ' Tokens only: 960 / 20.4 = 47.1 and 960 / 3.6 = 266.7.
         f.SpecLevelBox.Text = ""
         f.token2.Checked = True
         Click(f.CalculateButton)
-        Assert.Equal("47", f.skillmin.Text)
+        Assert.Equal("48", f.skillmin.Text)
         Assert.Equal("267", f.trivial.Text)
         ' Expertise snaps 64 ingots to 32 and multiplies the creative stat by 20: 480 / 408 = 1.2
         ' and 480 / 72 = 6.7.
@@ -86,7 +87,7 @@ Public Class SmithTests
         f.ingots.Text = "64"
         Click(f.CalculateButton)
         Assert.Equal(" 480", f.TotalDifficultyBox.Text)
-        Assert.Equal("1", f.skillmin.Text)
+        Assert.Equal("2", f.skillmin.Text)
         Assert.Equal("7", f.trivial.Text)
         ' No creative stat: both stay empty.
         f.cstat.Text = ""
