@@ -54,7 +54,6 @@ Public Class MenuTests
 
         Click(launcher.closeall)
         Forms.Boss.Close()
-        Forms.maplabbasement.Close()
         launcher.Close()
     End Sub
 
@@ -71,7 +70,6 @@ Public Class MenuTests
         Click(menu.possecalc)
         AssertOpen(Forms.posse, " PocketWiki - Possessed Monster Calculator")
         Click(Forms.Launcher.closeall)
-        Forms.damage.Close()
     End Sub
 
     <Fact>
