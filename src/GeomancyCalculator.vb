@@ -124,7 +124,7 @@ Public Class GeomancyCalculator
     ''' 60 / 0.9 - 1 = 65.67, shown as 65, and the last box 60 / 1.3 - 1 = 45.15, shown as 45.
     ''' </summary>
     Private Sub dodge_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dodge.TextChanged
-        Dim dep, cre, tig, gol, spi, wer, ske As Double
+        Dim spi, cre, tig, gol, vis, wer, ske As Double
         Dim dgl As Integer
         ' Val yields 0 for empty text. Its Double result is rounded into the Integer. The box
         ' takes at most four digits, so dgl stays between 0 and 9999.
@@ -134,11 +134,9 @@ Public Class GeomancyCalculator
         ' The 23 floor is tested on the unrounded value, so 22.9 shows 0 and not 22. With an empty
         ' box or dodge 0, every result is below 23 and all boxes show 0.
         If gol < 23 Then goldepth.Text = 0
-        ' The result of spi goes to visdepth, and the result of dep further down goes to spidepth.
-        ' Keep these pairs together if the variables are renamed.
-        spi = ((dgl + 10) / 0.8) - 1
-        visdepth.Text = Int(spi)
-        If spi < 23 Then visdepth.Text = 0
+        vis = ((dgl + 10) / 0.8) - 1
+        visdepth.Text = Int(vis)
+        If vis < 23 Then visdepth.Text = 0
         tig = ((dgl + 10) / 0.9) - 1
         tigdepth.Text = Int(tig)
         If tig < 23 Then tigdepth.Text = 0
@@ -151,9 +149,9 @@ Public Class GeomancyCalculator
         wer = ((dgl + 10) / 1.2) - 1
         wwdepth.Text = Int(wer)
         If wer < 23 Then wwdepth.Text = 0
-        dep = ((dgl + 10) / 1.3) - 1
-        spidepth.Text = Int(dep)
-        If dep < 23 Then spidepth.Text = 0
+        spi = ((dgl + 10) / 1.3) - 1
+        spidepth.Text = Int(spi)
+        If spi < 23 Then spidepth.Text = 0
     End Sub
 
     ''' <summary>
