@@ -5,18 +5,18 @@ Public Class damage
     Public Function totaldamage() As Integer
 
         ' Physical stat adds 15% per point: base 100 with stat 10 gives 250.
-        Dim ok As Integer = Math.Floor(Val(basedmg.Text) * (1 + 0.15 * Val(pstat.Text)))
-        Dim sok As Short = Math.Floor(Val(strtotpwr.Text))
+        Dim statdamage As Integer = Math.Floor(Val(basedmg.Text) * (1 + 0.15 * Val(pstat.Text)))
+        Dim strengthdamage As Short = Math.Floor(Val(strtotpwr.Text))
         ' Mastery adds half of level times physical stat: level 4 with stat 10 adds 20.
         Dim masterydamage As Integer = Math.Floor(0.5 * Val(masterylvl.Text) * Val(pstat.Text))
 
         ' Spec adds 5% per point to sword and strength damage only. Lifesteal and mastery are
         ' added after it.
-        Return Math.Floor((ok + sok) * (1 + 0.05 * Val(fspec.Text)) + suck() + masterydamage)
+        Return Math.Floor((statdamage + strengthdamage) * (1 + 0.05 * Val(fspec.Text)) + lifesteal() + masterydamage)
 
     End Function
 
-    Public Function suck() As Short
+    Public Function lifesteal() As Short
         ' Val reads an empty box as 0, so lifesteal stays 0 until both its inputs are filled.
         If Val(lstotpwr.Text) = 0 Or Val(maxhp.Text) = 0 Then Return 0
         ' Lifesteal is the pre-mastery damage times lifesteal totem power over 40, capped at a
