@@ -186,7 +186,7 @@ Public Class XpToNextLevelForm
     ''' Row 2 copy of the row 1 level handler. Its formulas and indices must stay in step with row
     ''' 1.
     ''' </summary>
-    Private Sub lvli2_changeTextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Row2LevelBox.TextChanged
+    Private Sub lvli2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Row2LevelBox.TextChanged
         'if dodge, lvl*lvl*100
         If expmenu2.SelectedIndex = 0 Then
             Row2NeededXpBox.Text = ((Val(Row2LevelBox.Text) ^ 2) * 100) - Val(Row2CurrentXpBox.Text)
@@ -222,7 +222,7 @@ Public Class XpToNextLevelForm
     ''' <summary>
     ''' Row 2 copy of the row 1 current XP handler.
     ''' </summary>
-    Private Sub xpi2_changeTextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Row2CurrentXpBox.TextChanged
+    Private Sub xpi2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Row2CurrentXpBox.TextChanged
         If Val(Row2LevelBox.Text) = 0 Then
             Row2NeededXpBox.Text = 0
         ElseIf expmenu2.SelectedIndex = 0 Then
@@ -260,7 +260,7 @@ Public Class XpToNextLevelForm
     ''' Row 3 copy of the row 1 level handler. Its formulas and indices must stay in step with row
     ''' 1.
     ''' </summary>
-    Private Sub lvli3_changeTextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Row3LevelBox.TextChanged
+    Private Sub lvli3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Row3LevelBox.TextChanged
         'if dodge, lvl*lvl*100
         If expmenu3.SelectedIndex = 0 Then
             Row3NeededXpBox.Text = ((Val(Row3LevelBox.Text) ^ 2) * 100) - Val(Row3CurrentXpBox.Text)
@@ -296,7 +296,7 @@ Public Class XpToNextLevelForm
     ''' <summary>
     ''' Row 3 copy of the row 1 current XP handler.
     ''' </summary>
-    Private Sub xpi3_changeTextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Row3CurrentXpBox.TextChanged
+    Private Sub xpi3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Row3CurrentXpBox.TextChanged
         If Val(Row3LevelBox.Text) = 0 Then
             Row3NeededXpBox.Text = 0
         ElseIf expmenu3.SelectedIndex = 0 Then
