@@ -38,35 +38,35 @@ Public Class smith
         ' the snapped count is written back to the box.
         If ExpertiseCheck.Checked = False And Val(ingots.Text) > 64 Then
             Ingot = 64
-            ingots.Text = CStr(64)
+            ingots.Text = "64"
         ElseIf ExpertiseCheck.Checked = False And Val(ingots.Text) > 32 And Val(ingots.Text) < 64 Then
             Ingot = 32
-            ingots.Text = CStr(32)
+            ingots.Text = "32"
         ElseIf ExpertiseCheck.Checked = False And Val(ingots.Text) > 16 And Val(ingots.Text) < 32 Then
             Ingot = 16
-            ingots.Text = CStr(16)
+            ingots.Text = "16"
         ElseIf ExpertiseCheck.Checked = False And Val(ingots.Text) > 8 And Val(ingots.Text) < 16 Then
             Ingot = 8
-            ingots.Text = CStr(8)
+            ingots.Text = "8"
         ElseIf ExpertiseCheck.Checked = False And Val(ingots.Text) > 4 And Val(ingots.Text) < 8 Then
             Ingot = 4
-            ingots.Text = CStr(4)
+            ingots.Text = "4"
         ElseIf ExpertiseCheck.Checked = False And Val(ingots.Text) > 1 And Val(ingots.Text) < 4 Then
             Ingot = 1
-            ingots.Text = CStr(1)
+            ingots.Text = "1"
         End If
 
         ' With expertise the steps are 32, 20 and 1 instead, e.g. 25 becomes 20. Only one of the
         ' two blocks can apply, since each tests the checkbox.
         If ExpertiseCheck.Checked = True And Val(ingots.Text) > 32 Then
             Ingot = 32
-            ingots.Text = CStr(32)
+            ingots.Text = "32"
         ElseIf ExpertiseCheck.Checked = True And Val(ingots.Text) > 20 And Val(ingots.Text) < 32 Then
             Ingot = 20
-            ingots.Text = CStr(20)
+            ingots.Text = "20"
         ElseIf ExpertiseCheck.Checked = True And Val(ingots.Text) > 1 And Val(ingots.Text) < 20 Then
             Ingot = 1
-            ingots.Text = CStr(1)
+            ingots.Text = "1"
         End If
 
         Dust = CLng(Val(DustBox.Text)) 'Sets Dust to a value of Dust (duh)
@@ -110,7 +110,7 @@ Public Class smith
         ' kept only when both tokens and specialization are nonzero, because the branches below
         ' overwrite it with the 1.7 factor otherwise.
         If CreativeStat <> 0 Then
-            SkillMinimum = CDbl(TotalComplexity / ((CreativeStat * 1.68) * (1 + (Specialization * 0.05)) * (1 + (MetalTokens * 0.1))))
+            SkillMinimum = TotalComplexity / ((CreativeStat * 1.68) * (1 + (Specialization * 0.05)) * (1 + (MetalTokens * 0.1)))
             skillmin.Text = Rndup(CSng(Str(SkillMinimum)))
         End If
         If CreativeStat = Nothing Then
@@ -118,17 +118,17 @@ Public Class smith
         Else
             If MetalTokens = Nothing And Specialization = Nothing And CreativeStat > 0 Then
                 ' E.g. complexity 34 and creative stat 10: 34 / 17 = 2.
-                SkillMinimum = CDbl(TotalComplexity / (CreativeStat * 1.7))
+                SkillMinimum = TotalComplexity / (CreativeStat * 1.7)
                 skillmin.Text = Rndup(CSng(Str(SkillMinimum)))
 
             Else
                 If MetalTokens = Nothing And Specialization > 0 And CreativeStat > 0 Then
-                    SkillMinimum = CDbl(TotalComplexity / (CreativeStat * 1.7 * (1 + (Specialization * 0.05))))
+                    SkillMinimum = TotalComplexity / (CreativeStat * 1.7 * (1 + (Specialization * 0.05)))
                     skillmin.Text = Rndup(CSng(Str(SkillMinimum)))
 
                 Else
                     If Specialization = Nothing And MetalTokens > 0 And CreativeStat > 0 Then
-                        SkillMinimum = CDbl(TotalComplexity / (CreativeStat * 1.7 * (1 + (MetalTokens * 0.1))))
+                        SkillMinimum = TotalComplexity / (CreativeStat * 1.7 * (1 + (MetalTokens * 0.1)))
                         skillmin.Text = Rndup(CSng(Str(SkillMinimum)))
 
                     End If
@@ -139,7 +139,7 @@ Public Class smith
         If CreativeStat <> 0 Then
             ' Same ordering as the minimum skill: the 0.32 result stands only when tokens and
             ' specialization are both set, otherwise the 0.3 branches replace it.
-            TrivialLevel = CDbl(TotalComplexity / ((CreativeStat * 0.32) * (1 + (Specialization * 0.05)) * (1 + (MetalTokens * 0.1))))
+            TrivialLevel = TotalComplexity / ((CreativeStat * 0.32) * (1 + (Specialization * 0.05)) * (1 + (MetalTokens * 0.1)))
             trivial.Text = Rndup(CSng(Str(TrivialLevel)))
         End If
         If CreativeStat = Nothing Then
@@ -147,17 +147,17 @@ Public Class smith
         Else
             If MetalTokens = Nothing And Specialization = Nothing And CreativeStat > 0 Then
                 ' E.g. complexity 34 and creative stat 10: 34 / 3 = 11.33, which Rndup makes 12.
-                TrivialLevel = CDbl(TotalComplexity / (CreativeStat * 0.3))
+                TrivialLevel = TotalComplexity / (CreativeStat * 0.3)
                 trivial.Text = Rndup(CSng(Str(TrivialLevel)))
 
             Else
                 If MetalTokens = Nothing And Specialization > 0 And CreativeStat > 0 Then
-                    TrivialLevel = CDbl(TotalComplexity / (CreativeStat * 0.3 * (1 + (Specialization * 0.05))))
+                    TrivialLevel = TotalComplexity / (CreativeStat * 0.3 * (1 + (Specialization * 0.05)))
                     trivial.Text = Rndup(CSng(Str(TrivialLevel)))
 
                 Else
                     If Specialization = Nothing And MetalTokens > 0 And CreativeStat > 0 Then
-                        TrivialLevel = CDbl(TotalComplexity / (CreativeStat * 0.3 * (1 + (MetalTokens * 0.1))))
+                        TrivialLevel = TotalComplexity / (CreativeStat * 0.3 * (1 + (MetalTokens * 0.1)))
                         trivial.Text = Rndup(CSng(Str(TrivialLevel)))
 
                     End If
@@ -264,7 +264,7 @@ Public Class smith
         ingots.Text = ""
         DustBox.Text = ""
         ' 10 matches the designer's starting value for the creative stat.
-        cstat.Text = CStr(10)
+        cstat.Text = "10"
         SpecLevelBox.Text = ""
         TotalDifficultyBox.Text = ""
         skillmin.Text = ""
